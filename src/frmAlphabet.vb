@@ -1,0 +1,3 @@
+Public Class frmAlphabet
+    Inherits exerciseform
+End Class

@@ -1,0 +1,3 @@
+Public Class frmOddOut
+    Inherits exerciseform
+End Class

@@ -1,0 +1,3 @@
+Public Class frmOptions
+    Inherits exerciseform
+End Class

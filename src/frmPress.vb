@@ -1,0 +1,3 @@
+Public Class frmPress
+    Inherits exerciseform
+End Class

@@ -1,0 +1,3 @@
+Public Class frmSymbols1
+    Inherits exerciseform
+End Class
