@@ -12,5 +12,6 @@ Public Class _default
         Me.ClientSize = New System.Drawing.Size(800, 600)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.KeyPreview = True
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
     End Sub
 End Class

@@ -41,7 +41,8 @@ Public Class frmMainMenu
         ' clicks landing on the big labels would not open an exercise.
         For Each ctrl In Me.Controls
             If TypeOf ctrl Is Label Then
-
+                AddHandler ctrl.MouseEnter, AddressOf MouseEnterHandler
+                AddHandler ctrl.MouseLeave, AddressOf MouseLeaveHandler
             End If
             AddHandler ctrl.MouseDown, AddressOf MouseDownHandler 'handling inherited controls outside this class
             AddHandler ctrl.MouseMove, AddressOf MouseMoveHandler 'handling inherited controls outside this class
