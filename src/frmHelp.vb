@@ -23,8 +23,9 @@ Public Class frmHelp
 
     End Sub
 
-    Private Sub frmHelp_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.LostFocus
-        ' Disposing instead of hiding means each showing needs a new frmHelp instance.
+    Private Sub frmHelp_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Deactivate
+        ' Closes when another window takes the focus. Disposing instead of hiding means each
+        ' showing needs a new frmHelp instance.
         Me.Dispose()
     End Sub
 End Class

@@ -34,6 +34,8 @@ Module playsound2
 
     Private Sub PlayFile(ByVal strFile As String, ByVal fWait As Boolean)
         If Not fSounds OrElse Not File.Exists(strFile) Then Exit Sub
+        ' Tells which file plays, for a listener such as MONO_TRACE_LISTENER=Console.Error.
+        System.Diagnostics.Trace.WriteLine("Sound: " & strFile)
         Dim player As New System.Media.SoundPlayer(strFile)
         If fWait Then
             player.PlaySync()
