@@ -136,11 +136,11 @@ Public Class frmMainMenu
         Dim ctr As Control
         Dim fntNew As System.Drawing.Font
 
-        ' Cell index here uses quarter-width columns and third-height rows: column + 4 * row.
-        col = (CType(sender, Control).Left \ (Width / 4)) + 4 * (CType(sender, Control).Top \ (Height / 3))
+        ' Labels whose top left corner lies in the same grid cell as the sender's grow together.
+        col = ExerciseNr(CType(sender, Control).Left, CType(sender, Control).Top)
         For Each ctr In Controls
             If TypeOf ctr Is Label Then
-                num = (ctr.Left \ (Width / 4)) + 4 * (ctr.Top \ (Height / 3))
+                num = ExerciseNr(ctr.Left, ctr.Top)
                 If col = num Then
                     'Font intro här:
                     fntNew = New System.Drawing.Font(CType(ctr, Label).Font.Name, CType(ctr, Label).Font.Size + 1)
@@ -156,10 +156,10 @@ Public Class frmMainMenu
         Dim ctr As Control
         Dim fntNew As System.Drawing.Font
 
-        col = (CType(sender, Control).Left \ (Width / 4)) + 4 * (CType(sender, Control).Top \ (Height / 3))
+        col = ExerciseNr(CType(sender, Control).Left, CType(sender, Control).Top)
         For Each ctr In Controls
             If TypeOf ctr Is Label Then
-                num = (ctr.Left \ (Width / 4)) + 4 * (ctr.Top \ (Height / 3))
+                num = ExerciseNr(ctr.Left, ctr.Top)
                 If col = num Then
                     'Font intro här:
                     fntNew = New System.Drawing.Font(CType(ctr, Label).Font.Name, CType(ctr, Label).Font.Size - 1)
