@@ -14,7 +14,7 @@ Public Class OptionsTests
                                                    If ok Then o.cmdOK.PerformClick() Else o.cmdCancel.PerformClick()
                                                End Sub)
         KeyDown(menu, Keys.Alt Or Keys.F2)
-        Pump()
+        Pump(1000)
     End Sub
 
     <Fact>
@@ -48,11 +48,13 @@ Public Class OptionsTests
     Public Sub MusicOffStaysPausedAndOnPlaysOn()
         Dim menu As frmMainMenu = Shown(New frmMainMenu)
         Dim m As MidiFile = Field(menu, "m")
-        ' As the menu's Deactivate leaves it while the dialog is open.
-        m.Paused = True
+        ' Mono neither deactivates nor activates the menu around a modal dialog, as Windows does.
+        Raise(menu, "OnDeactivate", EventArgs.Empty)
         ChangeOptions(menu, Sub(o) o.chkMusic.Checked = False)
+        Raise(menu, "OnActivated", EventArgs.Empty)
         Assert.True(m.Paused)
         ChangeOptions(menu, Sub(o) o.chkMusic.Checked = True)
+        Raise(menu, "OnActivated", EventArgs.Empty)
         Assert.False(m.Paused)
     End Sub
 
