@@ -251,6 +251,9 @@ Public Class frmMainMenu
             Dim frmOpt As frmOptions
             frmOpt = New frmOptions
             frmOpt.ShowDialog()
+            ' Mono neither deactivates nor activates the menu around a modal dialog, so the music
+            ' follows the Music setting here.
+            m.Paused = Not fMusic
             ' Options may change the settings, so the texts and exit-button visibility are applied
             ' again.
             CreateExitButton()

@@ -76,7 +76,14 @@ Public Class ExerciseTests
 
     <Fact>
     Public Sub LettersSayAndDrawTheKeyAndRecolourOnColourKeys()
-        Dim f As frmLetters1 = Shown(New frmLetters1)
+        ' Opened from the menu's cell 4, it types A for itself.
+        Dim menu As frmMainMenu = Shown(New frmMainMenu)
+        Dim sounds As List(Of String) = Played(Sub()
+                                                   MouseDown(menu, 200, 300)
+                                                   Pump(1000)
+                                               End Sub)
+        Assert.Equal({"PLOPP2.wav", "English/A.wav"}, sounds)
+        Dim f As frmLetters1 = Application.OpenForms.OfType(Of frmLetters1)().Single()
         Dim b As SolidBrush = Field(f, "b")
         Pump(300)
         Assert.Equal({"English/5.wav"}, Played(Sub() KeyPress(f, "5"c)))

@@ -48,13 +48,11 @@ Public Class OptionsTests
     Public Sub MusicOffStaysPausedAndOnPlaysOn()
         Dim menu As frmMainMenu = Shown(New frmMainMenu)
         Dim m As MidiFile = Field(menu, "m")
-        ' Mono neither deactivates nor activates the menu around a modal dialog, as Windows does.
-        Raise(menu, "OnDeactivate", EventArgs.Empty)
         ChangeOptions(menu, Sub(o) o.chkMusic.Checked = False)
+        Assert.True(m.Paused)
         Raise(menu, "OnActivated", EventArgs.Empty)
         Assert.True(m.Paused)
         ChangeOptions(menu, Sub(o) o.chkMusic.Checked = True)
-        Raise(menu, "OnActivated", EventArgs.Empty)
         Assert.False(m.Paused)
     End Sub
 
