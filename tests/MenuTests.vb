@@ -6,15 +6,24 @@ Public Class MenuTests
         Reset()
     End Sub
 
-    ' Starts the program itself, as the README's start command does.
+    ' Starts the program itself, as the README's start command does, and waits for its menu.
     Private Function StartProgram() As Process
         Dim psi As New ProcessStartInfo("mono", "MiniSydarel.exe")
         psi.WorkingDirectory = GetAppPath()
         psi.UseShellExecute = False
         psi.RedirectStandardError = True
         Dim p As Process = Process.Start(psi)
-        Threading.Thread.Sleep(5000)
+        For i As Integer = 1 To 60
+            If WindowShown("MiniSydarel") Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Threading.Thread.Sleep(1500)
         Return p
+    End Function
+
+    Private Function WindowShown(ByVal title As String) As Boolean
+        Dim search As Process = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name ^" & title & "$") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Return search.StandardOutput.ReadToEnd().Trim() <> ""
     End Function
 
     Private Sub XdoKey(ByVal key As String)
@@ -33,12 +42,15 @@ Public Class MenuTests
     <Fact>
     Public Sub AltF4ShowsTheExitScreenAndItsCloseButtonEndsTheProgram()
         Dim p As Process = StartProgram()
-        XdoKey("alt+F4")
-        Assert.False(p.HasExited)
-        Dim search As Process = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name ^Minisebran$") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Assert.NotEqual("", search.StandardOutput.ReadToEnd().Trim())
-        XdoKey("Return")
-        Assert.True(p.WaitForExit(5000))
+        Try
+            XdoKey("alt+F4")
+            Assert.False(p.HasExited)
+            Assert.True(WindowShown("Minisebran"))
+            XdoKey("Return")
+            Assert.True(p.WaitForExit(5000))
+        Finally
+            If Not p.HasExited Then p.Kill()
+        End Try
     End Sub
 
     <Fact>
