@@ -6,6 +6,9 @@ Partial Public Class frmColors
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        If disposing Then
+            p.Dispose() : fontSydarel.Dispose() : bFlower.Dispose()
+        End If
         MyBase.Dispose(disposing)
     End Sub
 

@@ -27,6 +27,7 @@ Partial Public Class frmColors
         Next
         p.StartCap = Drawing2D.LineCap.Round
         p.EndCap = Drawing2D.LineCap.Round
+        b.Dispose()
     End Sub
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Red.Click
 

@@ -59,6 +59,7 @@ Public Class frmDoodle
             fDrawn = True
             w = 80 : f = New Font("Sydarel Symbols", ScaleItW(w, Me))
             DrawTextCenter(g, strImage, "", f, bFlower, CStr(e.X), CStr(e.Y))
+            f.Dispose()
         End If
 
         fDrawing = False
@@ -159,6 +160,7 @@ Public Class frmDoodle
                 DrawTextCenter(e.Graphics, Mid(strImages, i + 1, 1), "", f25, b, CLng((0.5 + i Mod 2) * picSymbols.Width) \ 2, CLng((0.5 + i \ 2) * picSymbols.Height) \ 10)
             End If
         Next
+        f1.Dispose() : f.Dispose() : fInt.Dispose() : b.Dispose()
     End Sub
 
     Private Sub picSymbols_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picSymbols.MouseDown

@@ -196,7 +196,7 @@ Partial Public Class frmLetters1
         '
         'PictureBox25
         '
-        Me.PictureBox25.BackColor = System.Drawing.Color.Red
+        Me.PictureBox25.BackColor = System.Drawing.Color.FromArgb(CType(CType(245, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.PictureBox25.Location = New System.Drawing.Point(742, 16)
         Me.PictureBox25.Name = "PictureBox25"
         Me.PictureBox25.Size = New System.Drawing.Size(48, 45)

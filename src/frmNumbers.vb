@@ -206,6 +206,7 @@ Public Class frmNumbers
             DrawTextCenter(g, Chr(Pictures(intCurrPicture).Ascii), "", f, b, _
                 intStartPos + (i - 1) * intSpace, picImages.Height / 2)
         Next i
+        b.Dispose() : f.Dispose() : g.Dispose()
     End Sub
 
     Private Sub frmNumbers_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint

@@ -60,11 +60,12 @@ Module general
     End Sub
 
     ''' <summary>
-    ''' The colour of a colour key, F2 to F11; the named Color.Black for every other key.
+    ''' The colour of a colour key, F2 to F11; the named Color.Black for every other key. F2's red
+    ''' is 245,0,0, as pure red is the see-through TransparencyKey of the drawing forms.
     ''' </summary>
     Public Function KeyColor(ByVal k As Keys) As Color
         Select Case k
-            Case Keys.F2 : Return Color.Red
+            Case Keys.F2 : Return Color.FromArgb(245, 0, 0)
             Case Keys.F3 : Return Color.Orange
             Case Keys.F4 : Return Color.Yellow
             Case Keys.F5 : Return Color.LimeGreen

@@ -93,6 +93,7 @@ Public Class ExerciseTests
 
         KeyDown(f, Keys.F2)
         Assert.Equal(KeyColor(Keys.F2), b.Color)
+        Assert.NotEqual(f.TransparencyKey.ToArgb, b.Color.ToArgb)
         KeyDown(f, Keys.X)
         Assert.Equal(KeyColor(Keys.F2), b.Color)
     End Sub
@@ -112,6 +113,10 @@ Public Class ExerciseTests
     <Fact>
     Public Sub LettersMouseDrawsInTheSwatchColour()
         Dim f As frmLetters1 = Shown(New frmLetters1)
+        ' No swatch is the form's see-through colour.
+        For Each c As Control In f.Controls
+            Assert.NotEqual(f.TransparencyKey.ToArgb, c.BackColor.ToArgb)
+        Next
         Click(f.PictureBox13)
         Assert.Equal(f.PictureBox13.Left + 16, f.picSelected.Left)
         MouseDown(f, 150, 500)
