@@ -29,7 +29,7 @@ Partial Public Class frmColors
         p.EndCap = Drawing2D.LineCap.Round
         b.Dispose()
     End Sub
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Red.Click
+    Private Sub Red_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Red.Click
 
     End Sub
 
@@ -72,7 +72,7 @@ Partial Public Class frmColors
         Application.DoEvents()
         bInside = False
     End Sub
-    Private Sub frmLetters1_MouseMove(ByVal sender As Object, _
+    Private Sub frmColors_MouseMove(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If e.Button <> MouseButtons.Left Then Return
         If x <> -1 And fDrawing Then

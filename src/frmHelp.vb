@@ -23,7 +23,7 @@ Public Class frmHelp
 
     End Sub
 
-    Private Sub frmHelp_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Deactivate
+    Private Sub frmHelp_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Deactivate
         ' Closes when another window takes the focus. Disposing instead of hiding means each
         ' showing needs a new frmHelp instance.
         Me.Dispose()

@@ -122,10 +122,10 @@ Public Class frmNumbers
         g.DrawString(s, f, b, intX2, intY2)
     End Sub
 
-    Private Sub frmAlphabet_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
+    Private Sub frmNumbers_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
     End Sub
 
-    Private Sub frmAlphabet_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub frmNumbers_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         Dim i As Object
         Dim j As Object
 
