@@ -11,7 +11,7 @@ Public Class frmNumbers
 
     End Sub
 
-    Dim strAlphabet = "0123456789"
+    Dim strDigits = "0123456789"
     Dim intX As Integer = 5
     Dim intY As Integer = 2
     Dim intXSize As Long
@@ -29,7 +29,7 @@ Public Class frmNumbers
     Dim intCurrPicture As Integer
     Dim Pictures(6) As Picture
 
-    Dim h As Boolean
+    Dim fUpdating As Boolean
 
     Structure Picture
         Dim Ascii As Integer
@@ -71,7 +71,7 @@ Public Class frmNumbers
         colColors(10) = Color.RoyalBlue
     End Sub
 
-    Private Sub DrawAlphabet()
+    Private Sub DrawNumbers()
         Dim g As Graphics = Me.CreateGraphics
         Dim i As Integer
         Dim j As Integer
@@ -82,28 +82,28 @@ Public Class frmNumbers
 
         For i = 1 To intX
             For j = 1 To intY
-                Call DrawSingleLetter(g, i, j, Color.White)
+                Call DrawSingleNumber(g, i, j, Color.White)
             Next j
 
             If i < intX Then
-                g.FillRectangle(b, New Rectangle(intXSize * i + ScaleItW(50, Me) - 1, ScaleItH(50, Me) - 1, 2, Me.Height * 0.6 - ScaleItH(100, Me)))
+                g.FillRectangle(b, New Rectangle(intXSize * i + ScaleItW(intBorder, Me) - 1, ScaleItH(intBorder, Me) - 1, 2, Me.Height * 0.6 - ScaleItH(intBorder * 2, Me)))
             End If
         Next i
 
         For j = 1 To intY - 1
-            g.FillRectangle(b, New Rectangle(ScaleItW(intBorder, Me) - 1, intYSize * j + ScaleItH(50, Me) - 1, Me.Width - ScaleItW(100, Me), 2))
+            g.FillRectangle(b, New Rectangle(ScaleItW(intBorder, Me) - 1, intYSize * j + ScaleItH(intBorder, Me) - 1, Me.Width - ScaleItW(intBorder * 2, Me), 2))
         Next j
         g.Dispose()
     End Sub
 
-    Private Sub DrawSingleLetter(ByVal g As Graphics, ByVal i As Long, ByVal j As Long, ByVal c As Color)
+    Private Sub DrawSingleNumber(ByVal g As Graphics, ByVal i As Long, ByVal j As Long, ByVal c As Color)
         Dim intX2 As Long
         Dim intY2 As Long
         Dim l As Long
         Dim m As Long
         Dim s As String
 
-        s = Mid(strAlphabet, i + (j - 1) * intX, 1)
+        s = Mid(strDigits, i + (j - 1) * intX, 1)
 
         l = g.MeasureString(s, f).Width
         m = g.MeasureString(s, f).Height
@@ -154,8 +154,8 @@ Public Class frmNumbers
 
         ' The flag blocks a second update while this one runs, since Application.DoEvents can
         ' dispatch another click or key press. A blocked call only redraws its tile in white.
-        If Not h Then
-            h = True
+        If Not fUpdating Then
+            fUpdating = True
 
             ' Colours cycle through colColors(1) to colColors(10). Index 0 is never used.
             colColor(i) = colColor(i) + 1
@@ -172,7 +172,7 @@ Public Class frmNumbers
 
             ' The colour is stepped before drawing, so the silver highlight already shows the
             ' tile's new fill.
-            DrawSingleLetter(g, x, y, Color.Silver)
+            DrawSingleNumber(g, x, y, Color.Silver)
 
             DrawImages(x + (y - 1) * intX - 1)
             intNumber = x + (y - 1) * intX - 1
@@ -181,9 +181,9 @@ Public Class frmNumbers
 
             Application.DoEvents()
 
-            h = False
+            fUpdating = False
         End If
-        DrawSingleLetter(g, x, y, Color.White)
+        DrawSingleNumber(g, x, y, Color.White)
 
         g.Dispose()
     End Sub
@@ -210,7 +210,7 @@ Public Class frmNumbers
     End Sub
 
     Private Sub frmNumbers_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
-        DrawAlphabet()
+        DrawNumbers()
     End Sub
 
     Private Sub picImages_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picImages.Click
@@ -225,7 +225,7 @@ Public Class frmNumbers
 
         ' InStr gives a 1-based position, or 0 for a key that is not a digit, and such keys are
         ' ignored.
-        i = InStr(strAlphabet, UCase(e.KeyChar))
+        i = InStr(strDigits, UCase(e.KeyChar))
 
         If i Then
             ' Position 8, the key '7', gives column 3, row 2.
