@@ -131,40 +131,40 @@ Public Class frmMainMenu
         MainMenu_MouseDown(Me, newEventArgs)
     End Sub
     Private Sub MouseEnterHandler(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim col As Integer 'Column
+        Dim nr As Integer
         Dim num As Integer
         Dim ctr As Control
         Dim fntNew As System.Drawing.Font
 
         ' Labels whose top left corner lies in the same grid cell as the sender's grow together.
-        col = ExerciseNr(CType(sender, Control).Left, CType(sender, Control).Top)
+        nr = ExerciseNr(CType(sender, Control).Left, CType(sender, Control).Top)
         For Each ctr In Controls
             If TypeOf ctr Is Label Then
                 num = ExerciseNr(ctr.Left, ctr.Top)
-                If col = num Then
+                If nr = num Then
                     'Font intro här:
-                    fntNew = New System.Drawing.Font(CType(ctr, Label).Font.Name, CType(ctr, Label).Font.Size + 1)
-                    fontOld = CType(ctr, Label).Font
-                    CType(ctr, Label).Font = fntNew
+                    fntNew = New System.Drawing.Font(ctr.Font.Name, ctr.Font.Size + 1)
+                    fontOld = ctr.Font
+                    ctr.Font = fntNew
                 End If
             End If
         Next
     End Sub
     Private Sub MouseLeaveHandler(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim col As Integer 'Column
+        Dim nr As Integer
         Dim num As Integer
         Dim ctr As Control
         Dim fntNew As System.Drawing.Font
 
-        col = ExerciseNr(CType(sender, Control).Left, CType(sender, Control).Top)
+        nr = ExerciseNr(CType(sender, Control).Left, CType(sender, Control).Top)
         For Each ctr In Controls
             If TypeOf ctr Is Label Then
                 num = ExerciseNr(ctr.Left, ctr.Top)
-                If col = num Then
+                If nr = num Then
                     'Font intro här:
-                    fntNew = New System.Drawing.Font(CType(ctr, Label).Font.Name, CType(ctr, Label).Font.Size - 1)
-                    fontOld = CType(ctr, Label).Font
-                    CType(ctr, Label).Font = fntNew
+                    fntNew = New System.Drawing.Font(ctr.Font.Name, ctr.Font.Size - 1)
+                    fontOld = ctr.Font
+                    ctr.Font = fntNew
                 End If
             End If
         Next
