@@ -16,18 +16,15 @@ Partial Public Class frmColors
     End Sub
 
     Private Sub frmColors_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim b As New SolidBrush(Color.Green)
-        Dim cControls(10) As Color
-        Dim x As Control
+        Dim c As Control
         ' Every PictureBox gets the click handler, including the dividers and the backdrop.
-        For Each x In Me.Controls
-            If TypeOf x Is PictureBox Then
-                AddHandler x.Click, AddressOf ClickHandler
+        For Each c In Me.Controls
+            If TypeOf c Is PictureBox Then
+                AddHandler c.Click, AddressOf ClickHandler
             End If
         Next
         p.StartCap = Drawing2D.LineCap.Round
         p.EndCap = Drawing2D.LineCap.Round
-        b.Dispose()
     End Sub
     Private Sub Red_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Red.Click
 
@@ -79,11 +76,10 @@ Partial Public Class frmColors
             p.Width = ScaleItW(100, Me)
             p.StartCap = Drawing2D.LineCap.Round
             p.EndCap = p.StartCap
-            Dim q As Graphics = Me.CreateGraphics
-            q.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-            q.DrawLine(p, CType(x, Single), CType(Y, Single), CType(e.X, _
-                    Single), CType(e.Y, Single))
-            q.Dispose()
+            Dim g As Graphics = Me.CreateGraphics
+            g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+            g.DrawLine(p, x, Y, e.X, e.Y)
+            g.Dispose()
         End If
         ' The next segment starts where this one ended, so the segments join into one stroke.
         x = e.X

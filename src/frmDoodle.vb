@@ -55,10 +55,9 @@ Public Class frmDoodle
 
         ElseIf intImageNr > 2 And e.Button = Windows.Forms.MouseButtons.Left Then
             Dim f As Font
-            Dim w As Integer
             fDrawn = True
-            w = 80 : f = New Font("Sydarel Symbols", ScaleItW(w, Me))
-            DrawTextCenter(g, strImage, "", f, bFlower, CStr(e.X), CStr(e.Y))
+            f = New Font("Sydarel Symbols", ScaleItW(80, Me))
+            DrawTextCenter(g, strImage, "", f, bFlower, e.X, e.Y)
             f.Dispose()
         End If
 
@@ -122,8 +121,8 @@ Public Class frmDoodle
         SelectColor(sender)
     End Sub
 
-    Private Sub SelectColor(ByVal p2 As PictureBox)
-        Dim c As Color = p2.BackColor
+    Private Sub SelectColor(ByVal pic As PictureBox)
+        Dim c As Color = pic.BackColor
         p.Color = c
         bFlower.Color = c
         ' Repaints so the highlighted symbol shows the new colour.
@@ -131,14 +130,14 @@ Public Class frmDoodle
 
         ' Places the marker over the middle third of the swatch, e.g. 48 by 45 at (7, 9) gives 16
         ' by 15 at (23, 24).
-        picSelected.Left = CType(p2.Left + p2.Width / 3, Integer)
-        picSelected.Width = CType(p2.Width / 3, Integer)
-        picSelected.Top = CType(p2.Top + p2.Height / 3, Integer)
-        picSelected.Height = CType(p2.Height / 3, Integer)
+        picSelected.Left = pic.Left + pic.Width / 3
+        picSelected.Width = pic.Width / 3
+        picSelected.Top = pic.Top + pic.Height / 3
+        picSelected.Height = pic.Height / 3
     End Sub
 
     Private Sub picSymbols_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles picSymbols.Paint
-        Dim f1, f, fInt, f25 As Font
+        Dim f1, f, fInt, fSymbol As Font
         Dim b As SolidBrush = New SolidBrush(Color.FromArgb(255, 40, 40, 40))
         Dim i As Integer
         f1 = New Font("Sydarel Symbols", ScaleItW(50, Me))
@@ -148,16 +147,16 @@ Public Class frmDoodle
         ' current colour, the rest dark grey.
         For i = 0 To 19
             If i = 0 Then
-                f25 = fInt
+                fSymbol = fInt
             ElseIf i = 1 Or i = 6 Then
-                f25 = f
+                fSymbol = f
             Else
-                f25 = f1
+                fSymbol = f1
             End If
             If intImageNr = (i + 1) Then
-                DrawTextCenter(e.Graphics, Mid(strImages, i + 1, 1), "", f25, bFlower, CLng((0.5 + i Mod 2) * picSymbols.Width) \ 2, CLng((0.5 + i \ 2) * picSymbols.Height) \ 10)
+                DrawTextCenter(e.Graphics, Mid(strImages, i + 1, 1), "", fSymbol, bFlower, CLng((0.5 + i Mod 2) * picSymbols.Width) \ 2, CLng((0.5 + i \ 2) * picSymbols.Height) \ 10)
             Else
-                DrawTextCenter(e.Graphics, Mid(strImages, i + 1, 1), "", f25, b, CLng((0.5 + i Mod 2) * picSymbols.Width) \ 2, CLng((0.5 + i \ 2) * picSymbols.Height) \ 10)
+                DrawTextCenter(e.Graphics, Mid(strImages, i + 1, 1), "", fSymbol, b, CLng((0.5 + i Mod 2) * picSymbols.Width) \ 2, CLng((0.5 + i \ 2) * picSymbols.Height) \ 10)
             End If
         Next
         f1.Dispose() : f.Dispose() : fInt.Dispose() : b.Dispose()
