@@ -13,7 +13,7 @@ Partial Public Class frmLetters1
     Dim b As New SolidBrush(Color.FromName("white"))
     Dim bFlower As New SolidBrush(Color.FromName("white"))
     Dim p As New Pen(Color.FromArgb(255, 0, 100, 255))
-    Dim p2 As New Pen(Color.FromArgb(255, 0, 0, 0))
+    Dim pBlack As New Pen(Color.FromArgb(255, 0, 0, 0))
 
     Dim fontOld As Font
     Dim fontOld2 As Font
@@ -46,9 +46,9 @@ Partial Public Class frmLetters1
         p.StartCap = LineCap.Round
         p.EndCap = p.StartCap
 
-        p2.Width = 7 * Me.Height / 600
-        p2.StartCap = LineCap.Round
-        p2.EndCap = p.StartCap
+        pBlack.Width = 7 * Me.Height / 600
+        pBlack.StartCap = LineCap.Round
+        pBlack.EndCap = p.StartCap
 
 
     End Sub
@@ -98,12 +98,12 @@ Partial Public Class frmLetters1
 
     End Sub
     Private Sub frmLetters1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
-        Dim p4 As Pen
+        Dim pDraw As Pen
         ' The left button draws in the chosen colour, other buttons in black.
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            p4 = p
+            pDraw = p
         Else
-            p4 = p2
+            pDraw = pBlack
         End If
 
         ' x = -1 means there is no previous point, so no segment starts from it.
@@ -112,7 +112,7 @@ Partial Public Class frmLetters1
             Dim g As Graphics
             g = Me.CreateGraphics
             g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-            g.DrawLine(p4, x, y, e.X, e.Y)
+            g.DrawLine(pDraw, x, y, e.X, e.Y)
             g.Dispose()
         End If
         x = e.X
@@ -129,23 +129,22 @@ Partial Public Class frmLetters1
 
     Private Sub frmLetters1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         Dim g As Graphics = Me.CreateGraphics
-        Dim p3 As Pen
+        Dim pDraw As Pen
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            p3 = p
+            pDraw = p
         Else
-            p3 = p2
+            pDraw = pBlack
         End If
 
         g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         ' A one-pixel segment with round caps leaves a dot when the button is released without
         ' moving.
-        g.DrawLine(p3, e.X + 1, e.Y, e.X, e.Y)
+        g.DrawLine(pDraw, e.X + 1, e.Y, e.X, e.Y)
 
         g.Dispose()
 
         fDrawing = False
         x = -1
-        g.Dispose()
         playsound2.PlaySound("DROPP5")
 
 
@@ -163,17 +162,17 @@ Partial Public Class frmLetters1
         End If
 
     End Sub
-    Private Sub SelectColor(ByVal b As PictureBox)
+    Private Sub SelectColor(ByVal pic As PictureBox)
         Dim c As Color
-        c = b.BackColor
+        c = pic.BackColor
         p.Color = c
         bFlower.Color = c
         ' The marker covers the middle third of the swatch; for pic1 (48 x 45 at 13,14) it is 16 x
         ' 15 at 29,29.
-        picSelected.Left = b.Left + b.Width / 3
-        picSelected.Width = b.Width / 3
-        picSelected.Top = b.Top + b.Height / 3
-        picSelected.Height = b.Height / 3
+        picSelected.Left = pic.Left + pic.Width / 3
+        picSelected.Width = pic.Width / 3
+        picSelected.Top = pic.Top + pic.Height / 3
+        picSelected.Height = pic.Height / 3
 
     End Sub
     Private Sub tmrTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTimer.Tick
